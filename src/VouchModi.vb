@@ -99,6 +99,61 @@ Partial Public Class VouchModi
     Friend WithEvents comments As System.Windows.Forms.TextBox
     Friend WithEvents lblComments As System.Windows.Forms.Label
 
+    <DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}
+        Me.TG = New C1.Win.C1TrueDBGrid.C1TrueDBGrid With {.Name = "TG"}
+        Me.Label1 = New Label With {.Name = "Label1", .Text = "Label1"}
+        Me.Label2 = New Label With {.Name = "Label2", .Text = "Label2"}
+        Me.mont = New ComboBox With {.Name = "mont"}
+        Me.Label3 = New Label With {.Name = "Label3", .Text = "Label3"}
+        Me.Label4 = New Label With {.Name = "Label4", .Text = "Label4"}
+        Me.salesman = New ComboBox With {.Name = "salesman"}
+        Me.Label5 = New Label With {.Name = "Label5", .Text = "Label5"}
+        Me.lpo = New TextBox With {.Name = "lpo"}
+        Me.DEB = New Label With {.Name = "DEB", .Text = "DEB"}
+        Me.CRED = New Label With {.Name = "CRED", .Text = "CRED"}
+        Me.Label7 = New Label With {.Name = "Label7", .Text = "Label7"}
+        Me.Label8 = New Label With {.Name = "Label8", .Text = "Label8"}
+        Me.ADDBT = New Button With {.Name = "ADDBT", .Text = "ADDBT"}
+        Me.PRINTBT = New Button With {.Name = "PRINTBT", .Text = "PRINTBT"}
+        Me.POSTBT = New Button With {.Name = "POSTBT", .Text = "POSTBT"}
+        Me.EXITBT = New Button With {.Name = "EXITBT", .Text = "EXITBT"}
+        Me.[TYPE] = New ComboBox With {.Name = "TYPE"}
+        Me.Label6 = New Label With {.Name = "Label6", .Text = "Label6"}
+        Me.voucherno = New TextBox With {.Name = "voucherno"}
+        Me.voucherdate = New dtpikerediter.dtpickreditor With {.Name = "voucherdate"}
+        Me.ContextMenu1 = New ContextMenu()
+        Me.MenuItem1 = New MenuItem With {.Text = "MenuItem1"}
+        Me.MenuItem2 = New MenuItem With {.Text = "MenuItem2"}
+        Me.MenuItem4 = New MenuItem With {.Text = "MenuItem4"}
+        Me.c1DropLocn = New C1.Win.C1TrueDBGrid.C1TrueDBDropdown With {.Name = "c1DropLocn"}
+        Me.chkFC = New CheckBox With {.Name = "chkFC", .Text = "chkFC"}
+        Me.CheckBox1 = New CheckBox With {.Name = "CheckBox1", .Text = "CheckBox1"}
+        Me.tg1 = New C1.Win.C1TrueDBGrid.C1TrueDBGrid With {.Name = "tg1"}
+        Me.dept = New ComboBox With {.Name = "dept"}
+        Me.Label11 = New Label With {.Name = "Label11", .Text = "Label11"}
+        Me.Label9 = New Label With {.Name = "Label9", .Text = "Label9"}
+        Me.curDept = New TextBox With {.Name = "curDept"}
+        Me.Panel2 = New Panel With {.Name = "Panel2"}
+        Me.Label10 = New Label With {.Name = "Label10", .Text = "Label10"}
+        Me.Label12 = New Label With {.Name = "Label12", .Text = "Label12"}
+        Me.lblDiff = New Label With {.Name = "lblDiff", .Text = "lblDiff"}
+        Me.lblStatus = New Label With {.Name = "lblStatus", .Text = "lblStatus"}
+        Me.comments = New TextBox With {.Name = "comments"}
+        Me.lblComments = New Label With {.Name = "lblComments", .Text = "lblComments"}
+        Me.ContextMenu1.MenuItems.AddRange(New MenuItem() {Me.MenuItem1, Me.MenuItem2, Me.MenuItem4})
+        Me.TG.ContextMenu = Me.ContextMenu1
+        flow.Controls.AddRange(New Control() {Me.TG, Me.Label1, Me.Label2, Me.mont, Me.Label3, Me.Label4,
+            Me.salesman, Me.Label5, Me.lpo, Me.DEB, Me.CRED, Me.Label7, Me.Label8, Me.ADDBT, Me.PRINTBT,
+            Me.POSTBT, Me.EXITBT, Me.[TYPE], Me.Label6, Me.voucherno, Me.voucherdate, Me.c1DropLocn, Me.chkFC,
+            Me.CheckBox1, Me.tg1, Me.dept, Me.Label11, Me.Label9, Me.curDept, Me.Panel2, Me.Label10, Me.Label12,
+            Me.lblDiff, Me.lblStatus, Me.comments, Me.lblComments})
+        Me.Controls.Add(flow)
+        Me.ClientSize = New System.Drawing.Size(1000, 700)
+        Me.Name = "VouchModi"
+        Me.Text = "VouchModi"
+    End Sub
+
 #End Region
 
 

@@ -43,4 +43,103 @@ Partial Class salesInvoiceViewPrint
     Friend WithEvents Button22 As System.Windows.Forms.Button
     Friend WithEvents Button23 As System.Windows.Forms.Button
 
+    <DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}
+        Me.chgDB = New Button With {.Name = "chgDB", .Text = "chgDB"}
+        Me.GroupBox1 = New GroupBox With {.Name = "GroupBox1", .Text = "GroupBox1"}
+        Me.TXTSLNO = New TextBox With {.Name = "TXTSLNO"}
+        Me.txtModi = New TextBox With {.Name = "txtModi"}
+        Me.rdCashCredit = New RadioButton With {.Name = "rdCashCredit", .Text = "rdCashCredit"}
+        Me.rdCash = New RadioButton With {.Name = "rdCash", .Text = "rdCash"}
+        Me.Button2 = New Button With {.Name = "Button2", .Text = "Button2"}
+        Me.rdCredit = New RadioButton With {.Name = "rdCredit", .Text = "rdCredit"}
+        Me.sinvSearch = New TextBox With {.Name = "sinvSearch"}
+        Me.chkRemarks = New CheckBox With {.Name = "chkRemarks", .Text = "chkRemarks"}
+        Me.ComboBox1 = New ComboBox With {.Name = "ComboBox1"}
+        Me.Button1 = New Button With {.Name = "Button1", .Text = "Button1"}
+        Me.Button10 = New Button With {.Name = "Button10", .Text = "Button10"}
+        Me.Button4 = New Button With {.Name = "Button4", .Text = "Button4"}
+        Me.C1BarCode1 = New C1.Win.C1BarCode.C1BarCode With {.Name = "C1BarCode1"}
+        Me.printBt = New Button With {.Name = "printBt", .Text = "printBt"}
+        Me.Label6 = New Label With {.Name = "Label6", .Text = "Label6"}
+        Me.salesmanL = New Label With {.Name = "salesmanL", .Text = "salesmanL"}
+        Me.Label5 = New Label With {.Name = "Label5", .Text = "Label5"}
+        Me.Dtpickreditor2 = New dtpikerediter.dtpickreditor With {.Name = "Dtpickreditor2"}
+        Me.Label4 = New Label With {.Name = "Label4", .Text = "Label4"}
+        Me.applyBt = New Button With {.Name = "applyBt", .Text = "applyBt"}
+        Me.salesman = New ComboBox With {.Name = "salesman"}
+        Me.quotNo = New TextBox With {.Name = "quotNo"}
+        Me.Button5 = New Button With {.Name = "Button5", .Text = "Button5"}
+        Me.Label3 = New Label With {.Name = "Label3", .Text = "Label3"}
+        Me.Button8 = New Button With {.Name = "Button8", .Text = "Button8"}
+        Me.Label1 = New Label With {.Name = "Label1", .Text = "Label1"}
+        Me.Button11 = New Button With {.Name = "Button11", .Text = "Button11"}
+        Me.Button9 = New Button With {.Name = "Button9", .Text = "Button9"}
+        Me.Label2 = New Label With {.Name = "Label2", .Text = "Label2"}
+        Me.Button7 = New Button With {.Name = "Button7", .Text = "Button7"}
+        Me.Button6 = New Button With {.Name = "Button6", .Text = "Button6"}
+        Me.tggrp = New C1.Win.C1TrueDBGrid.C1TrueDBGrid With {.Name = "tggrp"}
+        Me.dept = New ComboBox With {.Name = "dept"}
+        Me.Label11 = New Label With {.Name = "Label11", .Text = "Label11"}
+        Me.exitBt = New Button With {.Name = "exitBt", .Text = "exitBt"}
+        Me.Dtpickreditor1 = New dtpikerediter.dtpickreditor With {.Name = "Dtpickreditor1"}
+        Me.chkPreview = New CheckBox With {.Name = "chkPreview", .Text = "chkPreview"}
+        Me.Panel3 = New Panel With {.Name = "Panel3"}
+        Me.Label7 = New Label With {.Name = "Label7", .Text = "Label7"}
+        Me.Label8 = New Label With {.Name = "Label8", .Text = "Label8"}
+        Me.cmbLang = New ComboBox With {.Name = "cmbLang"}
+        Me.Button12 = New Button With {.Name = "Button12", .Text = "Button12"}
+        Me.CheckBox1 = New CheckBox With {.Name = "CheckBox1", .Text = "CheckBox1"}
+        Me.Button13 = New Button With {.Name = "Button13", .Text = "Button13"}
+        Me.RATE = New TextBox With {.Name = "RATE"}
+        Me.RATEL = New Label With {.Name = "RATEL", .Text = "RATEL"}
+        Me.fcL = New Label With {.Name = "fcL", .Text = "fcL"}
+        Me.fc = New ComboBox With {.Name = "fc"}
+        Me.Button14 = New Button With {.Name = "Button14", .Text = "Button14"}
+        Me.txtCreateTime = New TextBox With {.Name = "txtCreateTime"}
+        Me.Label9 = New Label With {.Name = "Label9", .Text = "Label9"}
+        Me.Button15 = New Button With {.Name = "Button15", .Text = "Button15"}
+        Me.Button16 = New Button With {.Name = "Button16", .Text = "Button16"}
+        Me.lblNet = New Label With {.Name = "lblNet", .Text = "lblNet"}
+        Me.Label12 = New Label With {.Name = "Label12", .Text = "Label12"}
+        Me.lblDisc = New Label With {.Name = "lblDisc", .Text = "lblDisc"}
+        Me.Label10 = New Label With {.Name = "Label10", .Text = "Label10"}
+        Me.lblGross = New Label With {.Name = "lblGross", .Text = "lblGross"}
+        Me.Label13 = New Label With {.Name = "Label13", .Text = "Label13"}
+        Me.Button17 = New Button With {.Name = "Button17", .Text = "Button17"}
+        Me.chkDummy = New CheckBox With {.Name = "chkDummy", .Text = "chkDummy"}
+        Me.Label14 = New Label With {.Name = "Label14", .Text = "Label14"}
+        Me.Label15 = New Label With {.Name = "Label15", .Text = "Label15"}
+        Me.Button18 = New Button With {.Name = "Button18", .Text = "Button18"}
+        Me.pnlPackingList = New Panel With {.Name = "pnlPackingList"}
+        Me.Button19 = New Button With {.Name = "Button19", .Text = "Button19"}
+        Me.invFrom = New TextBox With {.Name = "invFrom"}
+        Me.invTo = New TextBox With {.Name = "invTo"}
+        Me.chkAll = New CheckBox With {.Name = "chkAll", .Text = "chkAll"}
+        Me.chkComm = New CheckBox With {.Name = "chkComm", .Text = "chkComm"}
+        Me.tgPrintStatus = New C1.Win.C1TrueDBGrid.C1TrueDBGrid With {.Name = "tgPrintStatus"}
+        Me.Button20 = New Button With {.Name = "Button20", .Text = "Button20"}
+        Me.Button3 = New Button With {.Name = "Button3", .Text = "Button3"}
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.Button21 = New Button With {.Name = "Button21", .Text = "Button21"}
+        Me.Button22 = New Button With {.Name = "Button22", .Text = "Button22"}
+        Me.Button23 = New Button With {.Name = "Button23", .Text = "Button23"}
+        flow.Controls.AddRange(New Control() {Me.chgDB, Me.GroupBox1, Me.TXTSLNO, Me.txtModi,
+            Me.rdCashCredit, Me.rdCash, Me.Button2, Me.rdCredit, Me.sinvSearch, Me.chkRemarks, Me.ComboBox1,
+            Me.Button1, Me.Button10, Me.Button4, Me.C1BarCode1, Me.printBt, Me.Label6, Me.salesmanL, Me.Label5,
+            Me.Dtpickreditor2, Me.Label4, Me.applyBt, Me.salesman, Me.quotNo, Me.Button5, Me.Label3, Me.Button8,
+            Me.Label1, Me.Button11, Me.Button9, Me.Label2, Me.Button7, Me.Button6, Me.tggrp, Me.dept,
+            Me.Label11, Me.exitBt, Me.Dtpickreditor1, Me.chkPreview, Me.Panel3, Me.Label7, Me.Label8,
+            Me.cmbLang, Me.Button12, Me.CheckBox1, Me.Button13, Me.RATE, Me.RATEL, Me.fcL, Me.fc, Me.Button14,
+            Me.txtCreateTime, Me.Label9, Me.Button15, Me.Button16, Me.lblNet, Me.Label12, Me.lblDisc,
+            Me.Label10, Me.lblGross, Me.Label13, Me.Button17, Me.chkDummy, Me.Label14, Me.Label15, Me.Button18,
+            Me.pnlPackingList, Me.Button19, Me.invFrom, Me.invTo, Me.chkAll, Me.chkComm, Me.tgPrintStatus,
+            Me.Button20, Me.Button3, Me.Button21, Me.Button22, Me.Button23})
+        Me.Controls.Add(flow)
+        Me.ClientSize = New System.Drawing.Size(1000, 700)
+        Me.Name = "salesInvoiceViewPrint"
+        Me.Text = "salesInvoiceViewPrint"
+    End Sub
+
 End Class
