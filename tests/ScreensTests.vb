@@ -7,6 +7,8 @@ Public Class ScreensTests
     <Theory>
     <InlineData("VouchModi")>
     <InlineData("salesInvoiceViewPrint")>
+    <InlineData("QuotViewPrint")>
+    <InlineData("NATIONALIDINFO")>
     Public Sub ScreenCreatesEveryDeclaredControlOnTheForm(ByVal name As String)
         Using screen = Program.NewScreen(name)
             Assert.Equal(name, screen.Text)
